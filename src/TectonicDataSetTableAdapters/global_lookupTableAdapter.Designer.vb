@@ -1,0 +1,350 @@
+Namespace TectonicDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class global_lookupTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.Devart.Data.SQLite.SQLiteDataAdapter
+        
+        Private _connection As Global.Devart.Data.SQLite.SQLiteConnection
+        
+        Private _transaction As Global.System.Data.Common.DbTransaction
+        
+        Private _commandCollection() As Global.Devart.Data.SQLite.SQLiteCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As Global.Devart.Data.SQLite.SQLiteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Friend Function GetConnection() As Global.Devart.Data.SQLite.SQLiteConnection
+            If (Me._connection Is Nothing) Then
+                Me.InitConnection
+            End If
+            Return Me._connection
+        End Function
+        
+        Friend Sub SetConnection(ByVal value As Global.Devart.Data.SQLite.SQLiteConnection)
+            Me._connection = value
+            If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                Me.Adapter.InsertCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                Me.Adapter.DeleteCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                Me.Adapter.UpdateCommand.Connection = value
+            End If
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                If (CType(Me.CommandCollection(i),Global.Devart.Data.SQLite.SQLiteCommand) IsNot Nothing) Then
+                    CType(Me.CommandCollection(i),Global.Devart.Data.SQLite.SQLiteCommand).Connection = value
+                End If
+                i = (i + 1)
+            Loop
+        End Sub
+        
+        Friend Function GetTransaction() As Global.System.Data.Common.DbTransaction
+            Return Me._transaction
+        End Function
+        
+        Friend Sub SetTransaction(ByVal value As Global.System.Data.Common.DbTransaction)
+            Me._transaction = value
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                CType(Me.CommandCollection(i),Global.System.Data.Common.DbCommand).Transaction = Me._transaction
+                i = (i + 1)
+            Loop
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                CType(Me.Adapter.DeleteCommand,Global.System.Data.Common.DbCommand).Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                CType(Me.Adapter.InsertCommand,Global.System.Data.Common.DbCommand).Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                CType(Me.Adapter.UpdateCommand,Global.System.Data.Common.DbCommand).Transaction = Me._transaction
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.Devart.Data.SQLite.SQLiteCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.Devart.Data.SQLite.SQLiteDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = Global.StringResolver.DecodeString(1409517950)
+            tableMapping.DataSetTable = Global.StringResolver.DecodeString(1409515651)
+            tableMapping.ColumnMappings.Add(Global.StringResolver.DecodeString(1409515775), Global.StringResolver.DecodeString(1409515775))
+            tableMapping.ColumnMappings.Add(Global.StringResolver.DecodeString(1409515750), Global.StringResolver.DecodeString(1409515750))
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.DeleteCommand = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._adapter.DeleteCommand.Connection = Me.GetConnection()
+            Me._adapter.DeleteCommand.CommandText = Global.StringResolver.DecodeString(1409521645)
+            Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+            Dim param As Global.Devart.Data.SQLite.SQLiteParameter = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409521416)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Integer
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515775)
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409521530)
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515750)
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            Me._adapter.InsertCommand = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._adapter.InsertCommand.Connection = Me.GetConnection()
+            Me._adapter.InsertCommand.CommandText = Global.StringResolver.DecodeString(1409521494)
+            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409515775)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Integer
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515775)
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409515750)
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515750)
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            Me._adapter.UpdateCommand = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._adapter.UpdateCommand.Connection = Me.GetConnection()
+            Me._adapter.UpdateCommand.CommandText = Global.StringResolver.DecodeString(1409519770)
+            Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409515775)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Integer
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515775)
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409515750)
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515750)
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409521416)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Integer
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515775)
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409521530)
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515750)
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.Devart.Data.SQLite.SQLiteConnection()
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.Devart.Data.SQLite.SQLiteCommand(0) {}
+            Me._commandCollection(0) = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._commandCollection(0).Connection = Me.GetConnection()
+            Me._commandCollection(0).CommandText = Global.StringResolver.DecodeString(1409519643)
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As TectonicDataSet.global_lookupDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As TectonicDataSet.global_lookupDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As TectonicDataSet.global_lookupDataTable = New TectonicDataSet.global_lookupDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As TectonicDataSet.global_lookupDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataSet As TectonicDataSet) As Integer
+            Return Me.Adapter.Update(dataSet, Global.StringResolver.DecodeString(1409515651))
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+        Public Overloads Overridable Function Delete(ByVal Original_no As Long, ByVal Original_name As String) As Integer
+            Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_no,Long)
+            If (Original_name Is Nothing) Then
+                Throw New Global.System.ArgumentNullException(Global.StringResolver.DecodeString(1409521530))
+            Else
+                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_name,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+            If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.DeleteCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.DeleteCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert(ByVal no As Long, ByVal name As String) As Integer
+            Me.Adapter.InsertCommand.Parameters(0).Value = CType(no,Long)
+            If (name Is Nothing) Then
+                Throw New Global.System.ArgumentNullException(Global.StringResolver.DecodeString(1409515750))
+            Else
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(name,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal no As Long, ByVal name As String, ByVal Original_no As Long, ByVal Original_name As String) As Integer
+            Me.Adapter.UpdateCommand.Parameters(0).Value = CType(no,Long)
+            If (name Is Nothing) Then
+                Throw New Global.System.ArgumentNullException(Global.StringResolver.DecodeString(1409515750))
+            Else
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(name,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(Original_no,Long)
+            If (Original_name Is Nothing) Then
+                Throw New Global.System.ArgumentNullException(Global.StringResolver.DecodeString(1409521530))
+            Else
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Original_name,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+            If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.UpdateCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.UpdateCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal name As String, ByVal Original_no As Long, ByVal Original_name As String) As Integer
+            Return Me.Update(Original_no, name, Original_no, Original_name)
+        End Function
+    End Class
+    
+End Namespace

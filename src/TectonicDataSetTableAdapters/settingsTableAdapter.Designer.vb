@@ -1,0 +1,317 @@
+Option Strict Off
+Option Explicit On
+
+Namespace TectonicDataSetTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class settingsTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.Devart.Data.SQLite.SQLiteDataAdapter
+        
+        Private _connection As Global.Devart.Data.SQLite.SQLiteConnection
+        
+        Private _transaction As Global.System.Data.Common.DbTransaction
+        
+        Private _commandCollection() As Global.Devart.Data.SQLite.SQLiteCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Friend ReadOnly Property Adapter() As Global.Devart.Data.SQLite.SQLiteDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        Friend Function GetConnection() As Global.Devart.Data.SQLite.SQLiteConnection
+            If (Me._connection Is Nothing) Then
+                Me.InitConnection
+            End If
+            Return Me._connection
+        End Function
+        
+        Friend Sub SetConnection(ByVal value As Global.Devart.Data.SQLite.SQLiteConnection)
+            Me._connection = value
+            If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                Me.Adapter.InsertCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                Me.Adapter.DeleteCommand.Connection = value
+            End If
+            If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                Me.Adapter.UpdateCommand.Connection = value
+            End If
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                    CType(Me.CommandCollection(i),Global.Devart.Data.SQLite.SQLiteCommand).Connection = value
+                End If
+                i = (i + 1)
+            Loop
+        End Sub
+        
+        Friend Function GetTransaction() As Global.System.Data.Common.DbTransaction
+            Return Me._transaction
+        End Function
+        
+        Friend Sub SetTransaction(ByVal value As Global.System.Data.Common.DbTransaction)
+            Me._transaction = value
+            Dim i As Integer = 0
+            Do While (i < Me.CommandCollection.Length)
+                CType(Me.CommandCollection(i),Global.System.Data.Common.DbCommand).Transaction = Me._transaction
+                i = (i + 1)
+            Loop
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.DeleteCommand) Is Nothing)) Then
+                CType(Me.Adapter.DeleteCommand,Global.System.Data.Common.DbCommand).Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.InsertCommand) Is Nothing)) Then
+                CType(Me.Adapter.InsertCommand,Global.System.Data.Common.DbCommand).Transaction = Me._transaction
+            End If
+            If ((Not (Me.Adapter) Is Nothing)  _
+                        AndAlso (Not (Me.Adapter.UpdateCommand) Is Nothing)) Then
+                CType(Me.Adapter.UpdateCommand,Global.System.Data.Common.DbCommand).Transaction = Me._transaction
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.Devart.Data.SQLite.SQLiteCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.Devart.Data.SQLite.SQLiteDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = Global.StringResolver.DecodeString(1409517950)
+            tableMapping.DataSetTable = Global.StringResolver.DecodeString(1409515777)
+            tableMapping.ColumnMappings.Add(Global.StringResolver.DecodeString(1409515894), Global.StringResolver.DecodeString(1409515894))
+            tableMapping.ColumnMappings.Add(Global.StringResolver.DecodeString(1409515880), Global.StringResolver.DecodeString(1409515880))
+            tableMapping.ColumnMappings.Add(Global.StringResolver.DecodeString(1409515843), Global.StringResolver.DecodeString(1409515843))
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.InsertCommand = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._adapter.InsertCommand.Connection = Me.GetConnection()
+            Me._adapter.InsertCommand.CommandText = Global.StringResolver.DecodeString(1409523651)
+            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            Dim param As Global.Devart.Data.SQLite.SQLiteParameter = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409515894)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515894)
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409515880)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515880)
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409515843)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515843)
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            Me._adapter.UpdateCommand = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._adapter.UpdateCommand.Connection = Me.GetConnection()
+            Me._adapter.UpdateCommand.CommandText = Global.StringResolver.DecodeString(1409521821)
+            Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409515894)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515894)
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409515880)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515880)
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409515843)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515843)
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409521738)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515894)
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409522071)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515880)
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = Global.StringResolver.DecodeString(1409522161)
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.[Integer]
+            param.IsNullable = true
+            param.SourceColumn = Global.StringResolver.DecodeString(1409515843)
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.Devart.Data.SQLite.SQLiteConnection()
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.Devart.Data.SQLite.SQLiteCommand(0) {}
+            Me._commandCollection(0) = New Global.Devart.Data.SQLite.SQLiteCommand()
+            Me._commandCollection(0).Connection = Me.GetConnection()
+            Me._commandCollection(0).CommandText = Global.StringResolver.DecodeString(1409522130)
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As TectonicDataSet.settingsDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As TectonicDataSet.settingsDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As TectonicDataSet.settingsDataTable = New TectonicDataSet.settingsDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As TectonicDataSet.settingsDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataSet As TectonicDataSet) As Integer
+            Return Me.Adapter.Update(dataSet, Global.StringResolver.DecodeString(1409515777))
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert(ByVal is_cacadore_enabled As Long, ByVal is_history_enabled As Long, ByVal is_triggers_enabled As Long) As Integer
+            Me.Adapter.InsertCommand.Parameters(0).Value = CType(is_cacadore_enabled,Long)
+            Me.Adapter.InsertCommand.Parameters(1).Value = CType(is_history_enabled,Long)
+            Me.Adapter.InsertCommand.Parameters(2).Value = CType(is_triggers_enabled,Long)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal is_cacadore_enabled As Long, ByVal is_history_enabled As Long, ByVal is_triggers_enabled As Long, ByVal Original_is_cacadore_enabled As Long, ByVal Original_is_history_enabled As Long, ByVal Original_is_triggers_enabled As Long) As Integer
+            Me.Adapter.UpdateCommand.Parameters(0).Value = CType(is_cacadore_enabled,Long)
+            Me.Adapter.UpdateCommand.Parameters(1).Value = CType(is_history_enabled,Long)
+            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(is_triggers_enabled,Long)
+            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Original_is_cacadore_enabled,Long)
+            Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Original_is_history_enabled,Long)
+            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Original_is_triggers_enabled,Long)
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+            If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.UpdateCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.UpdateCommand.Connection.Close
+                End If
+            End Try
+        End Function
+    End Class
+    
+End Namespace
