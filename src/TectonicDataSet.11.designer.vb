@@ -203,10 +203,10 @@ Partial Public Class TectonicDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property tasksRow() As tasksRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_triggers_0")),tasksRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_triggers_tasks")),tasksRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("FK_triggers_0"))
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_triggers_tasks"))
             End Set
         End Property
         

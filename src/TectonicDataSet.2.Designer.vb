@@ -86,10 +86,10 @@ Partial Public Class TectonicDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property tasksRow() As tasksRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("tasks_actions")),tasksRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_actions.task_id_tasks")),tasksRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("tasks_actions"))
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_actions.task_id_tasks"))
             End Set
         End Property
         
@@ -225,6 +225,16 @@ Partial Public Class TectonicDataSet
         Private _columnNo As Global.System.Data.DataColumn
         
         Private _columnName As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "global_lookup"
+            Me.BeginInit
+            Me.InitializeSchema
+            Me.EndInit
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -15,6 +15,16 @@ Partial Public Class TectonicDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "groups"
+            Me.BeginInit
+            Me.CreateColumns
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me._idDataColumn
@@ -295,10 +305,10 @@ Partial Public Class TectonicDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function GettasksRows() As tasksRow()
-            If (Me.Table.ChildRelations("FK_tasks_groups") Is Nothing) Then
+            If (Me.Table.ChildRelations("FK_tasks_groups_0") Is Nothing) Then
                 Return New tasksRow(-1) {}
             Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tasks_groups")),tasksRow())
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_tasks_groups_0")),tasksRow())
             End If
         End Function
     End Class
@@ -355,6 +365,16 @@ Partial Public Class TectonicDataSet
         Private _dateEntryDateColumn As Global.System.Data.DataColumn
         
         Private _statusColumn2 As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "history"
+            Me.BeginInit
+            Me.InitColumns
+            Me.EndInit
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -241,10 +241,10 @@ Partial Public Class TectonicDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property tasksRow() As tasksRow
             Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("history_tasks")),tasksRow)
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("FK_history_tasks")),tasksRow)
             End Get
             Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("history_tasks"))
+                Me.SetParentRow(value, Me.Table.ParentRelations("FK_history_tasks"))
             End Set
         End Property
     End Class
@@ -295,6 +295,16 @@ Partial Public Class TectonicDataSet
         Private _isHistoryEnabledColumn As Global.System.Data.DataColumn
         
         Private _isTriggersEnabledColumn As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "settings"
+            Me.BeginInit
+            Me.InitColumns
+            Me.EndInit
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -32,6 +32,16 @@ Partial Public Class TectonicDataSet
         
         Private _noColumn3 As Global.System.Data.DataColumn
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "task_variables"
+            Me.BeginInit
+            Me.CreateColumns
+            Me.EndInit
+        End Sub
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"), _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
         Public ReadOnly Property task_idColumn() As Global.System.Data.DataColumn
@@ -415,6 +425,16 @@ Partial Public Class TectonicDataSet
         Private _previousTriggerIdCol As Global.System.Data.DataColumn
         
         Private _currentTriggerIdCol As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tasks_states"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _

@@ -415,6 +415,16 @@ Partial Public Class TectonicDataSet
         
         Private _breakOnFailColumn As Global.System.Data.DataColumn
         
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "tasks"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Event tasksRowChanged As tasksRowChangeEventHandler
         

@@ -1,8 +1,197 @@
 Option Strict Off
 Option Explicit On
 
+<Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema")>  _
 Partial Public Class TectonicDataSet
     Inherits Global.System.Data.DataSet
+    
+    Private tableactions As actionsDataTable
+    
+    Private tableglobal_lookup As global_lookupDataTable
+    
+    Private tableglobals As globalsDataTable
+    
+    Private tablegroups As groupsDataTable
+    
+    Private tablehistory As historyDataTable
+    
+    Private tablesettings As settingsDataTable
+    
+    Private tablesqlite_sequence As sqlite_sequenceDataTable
+    
+    Private tabletask_variables As task_variablesDataTable
+    
+    Private tabletasks As tasksDataTable
+    
+    Private tabletasks_states As tasks_statesDataTable
+    
+    Private tabletriggers As triggersDataTable
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property actions() As actionsDataTable
+        Get
+            Return Me.tableactions
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property global_lookup() As global_lookupDataTable
+        Get
+            Return Me.tableglobal_lookup
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property globals() As globalsDataTable
+        Get
+            Return Me.tableglobals
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property groups() As groupsDataTable
+        Get
+            Return Me.tablegroups
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property history() As historyDataTable
+        Get
+            Return Me.tablehistory
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property settings() As settingsDataTable
+        Get
+            Return Me.tablesettings
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property sqlite_sequence() As sqlite_sequenceDataTable
+        Get
+            Return Me.tablesqlite_sequence
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property task_variables() As task_variablesDataTable
+        Get
+            Return Me.tabletask_variables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property tasks() As tasksDataTable
+        Get
+            Return Me.tabletasks
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property tasks_states() As tasks_statesDataTable
+        Get
+            Return Me.tabletasks_states
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property triggers() As triggersDataTable
+        Get
+            Return Me.tabletriggers
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Private Sub InitClass()
+        Me.DataSetName = "TectonicDataSet"
+        Me.Namespace = "http://tempuri.org/TectonicDataSet.xsd"
+        Me.tableactions = New actionsDataTable()
+        MyBase.Tables.Add(Me.tableactions)
+        Me.tableglobal_lookup = New global_lookupDataTable()
+        MyBase.Tables.Add(Me.tableglobal_lookup)
+        Me.tableglobals = New globalsDataTable()
+        MyBase.Tables.Add(Me.tableglobals)
+        Me.tablegroups = New groupsDataTable()
+        MyBase.Tables.Add(Me.tablegroups)
+        Me.tablehistory = New historyDataTable()
+        MyBase.Tables.Add(Me.tablehistory)
+        Me.tablesettings = New settingsDataTable()
+        MyBase.Tables.Add(Me.tablesettings)
+        Me.tablesqlite_sequence = New sqlite_sequenceDataTable()
+        MyBase.Tables.Add(Me.tablesqlite_sequence)
+        Me.tabletask_variables = New task_variablesDataTable()
+        MyBase.Tables.Add(Me.tabletask_variables)
+        Me.tabletasks = New tasksDataTable()
+        MyBase.Tables.Add(Me.tabletasks)
+        Me.tabletasks_states = New tasks_statesDataTable()
+        MyBase.Tables.Add(Me.tabletasks_states)
+        Me.tabletriggers = New triggersDataTable()
+        MyBase.Tables.Add(Me.tabletriggers)
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_actions.task_id_tasks", New Global.System.Data.DataColumn() {Me.tabletasks.idColumn}, New Global.System.Data.DataColumn() {Me.tableactions.task_idColumn}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("global_lookup_globals", New Global.System.Data.DataColumn() {Me.tableglobal_lookup.noColumn}, New Global.System.Data.DataColumn() {Me.tableglobals.typeColumn}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_groups_tasks", New Global.System.Data.DataColumn() {Me.tabletasks.idColumn}, New Global.System.Data.DataColumn() {Me.tablegroups.idColumn}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_tasks_groups_0", New Global.System.Data.DataColumn() {Me.tablegroups.idColumn}, New Global.System.Data.DataColumn() {Me.tabletasks.group_idColumn}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_history_tasks", New Global.System.Data.DataColumn() {Me.tabletasks.idColumn}, New Global.System.Data.DataColumn() {Me.tablehistory.task_idColumn}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_task_variables_tasks", New Global.System.Data.DataColumn() {Me.tabletasks.idColumn}, New Global.System.Data.DataColumn() {Me.tabletask_variables.task_idColumn}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_tasks_states_tasks", New Global.System.Data.DataColumn() {Me.tabletasks.idColumn}, New Global.System.Data.DataColumn() {Me.tabletasks_states.task_idColumn}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_triggers_tasks", New Global.System.Data.DataColumn() {Me.tabletasks.idColumn}, New Global.System.Data.DataColumn() {Me.tabletriggers.task_idColumn}, false))
+    End Sub
+    
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
@@ -82,6 +271,16 @@ Partial Public Class TectonicDataSet
         Private _exceptionsManagerColumnField As Global.System.Data.DataColumn
         
         Private _executionPrecedenceColumnField As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "actions"
+            Me.BeginInit
+            Me.CreateColumns
+            Me.EndInit
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -208,11 +407,11 @@ Partial Public Class TectonicDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Overloads Function AddactionsRow(ByVal task_id As String, ByVal parenttasksRowByFK_actions_tasks_0 As tasksRow, ByVal action_type As Long, ByVal is_inactive As Long, ByVal result As Long, ByVal input() As Byte, ByVal output() As Byte, ByVal shape() As Byte, ByVal description As String, ByVal ExceptionsManager() As Byte, ByVal execution_precedence As Long) As actionsRow
+        Public Overloads Function AddactionsRow(ByVal parenttasksRowByFK_actions_tasks_0 As tasksRow, ByVal action_id As String, ByVal action_type As Long, ByVal is_inactive As Long, ByVal result As Long, ByVal input() As Byte, ByVal output() As Byte, ByVal shape() As Byte, ByVal description As String, ByVal ExceptionsManager() As Byte, ByVal execution_precedence As Long) As actionsRow
             Dim rowactionsRow As actionsRow = CType(Me.NewRow,actionsRow)
-            Dim columnValuesArray() As Object = New Object() {task_id, Nothing, action_type, is_inactive, result, input, output, shape, description, ExceptionsManager, execution_precedence}
+            Dim columnValuesArray() As Object = New Object() {Nothing, action_id, action_type, is_inactive, result, input, output, shape, description, ExceptionsManager, execution_precedence}
             If (Not (parenttasksRowByFK_actions_tasks_0) Is Nothing) Then
-                columnValuesArray(1) = parenttasksRowByFK_actions_tasks_0(0)
+                columnValuesArray(0) = parenttasksRowByFK_actions_tasks_0(0)
             End If
             rowactionsRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowactionsRow)
