@@ -128,11 +128,6 @@ Namespace Devart.Data.SQLite
         Public Overrides Sub Rollback()
             Inner.Rollback()
         End Sub
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then Inner.Dispose()
-            MyBase.Dispose(disposing)
-        End Sub
     End Class
 
     Public Class SQLiteParameter
@@ -303,7 +298,6 @@ Namespace Devart.Data.SQLite
         ' Rewrites each "?" as a numbered name and binds both kinds of placeholder; quoted text and
         ' comments are copied as they are.
         Private Function CreateInnerCommand() As Global.Microsoft.Data.Sqlite.SqliteCommand
-            If _connection Is Nothing Then Throw New InvalidOperationException("The command has no connection.")
             Dim command As Global.Microsoft.Data.Sqlite.SqliteCommand = _connection.Inner.CreateCommand()
             Dim transaction As SQLiteTransaction = TryCast(DbTransaction, SQLiteTransaction)
             If transaction IsNot Nothing Then command.Transaction = transaction.Inner
