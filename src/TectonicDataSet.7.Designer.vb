@@ -168,6 +168,7 @@ Partial Public Class TectonicDataSet
             Me._variableValueColumn.AllowDBNull = false
             Me._noColumn3.AutoIncrement = true
             Me._noColumn3.AutoIncrementSeed = -1
+            Me._noColumn3.AutoIncrementStep = -1
             Me._noColumn3.AllowDBNull = false
             Me._noColumn3.Unique = true
         End Sub

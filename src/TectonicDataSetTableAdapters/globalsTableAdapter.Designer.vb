@@ -149,6 +149,22 @@ Namespace TectonicDataSetTableAdapters
             param.SourceColumn = "type"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_value"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "value"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_type"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "type"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.Devart.Data.SQLite.SQLiteCommand()
             Me._adapter.InsertCommand.Connection = Me.GetConnection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO ""globals"" (""name"", ""value"", ""type"") VALUES (:name, :value, :type)"
@@ -219,6 +235,22 @@ Namespace TectonicDataSetTableAdapters
             param.IsNullable = true
             param.SourceColumn = "type"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_value"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "value"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_type"
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "type"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
             Me._adapter.UpdateCommand.Parameters.Add(param)
         End Sub
         

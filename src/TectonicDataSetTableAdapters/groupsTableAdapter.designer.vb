@@ -138,6 +138,15 @@ Namespace TectonicDataSetTableAdapters
             param.SourceColumn = "name"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_name"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Int32
+            param.IsNullable = true
+            param.SourceColumn = "name"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.Devart.Data.SQLite.SQLiteCommand()
             Me._adapter.InsertCommand.Connection = Me.GetConnection()
             Me._adapter.InsertCommand.CommandText = "INSERT INTO ""groups"" (""id"", ""name"") VALUES (:id, :name)"
@@ -184,6 +193,15 @@ Namespace TectonicDataSetTableAdapters
             param.IsNullable = true
             param.SourceColumn = "name"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_name"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SQLiteType = Global.Devart.Data.SQLite.SQLiteType.Int32
+            param.IsNullable = true
+            param.SourceColumn = "name"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
             Me._adapter.UpdateCommand.Parameters.Add(param)
         End Sub
         

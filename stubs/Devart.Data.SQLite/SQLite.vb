@@ -341,8 +341,10 @@ Namespace Devart.Data.SQLite
             Return command
         End Function
 
+        ' A parameter typed as text binds its value as text, as the adapters' "1" flags need.
         Private Shared Sub Bind(command As Global.Microsoft.Data.Sqlite.SqliteCommand, name As String, parameter As DbParameter)
             Dim value As Object = If(parameter Is Nothing, Nothing, parameter.Value)
+            If TypeOf parameter Is SQLiteParameter AndAlso CType(parameter, SQLiteParameter).SQLiteType = SQLiteType.Text AndAlso TypeOf value Is IConvertible AndAlso Not IsDBNull(value) Then value = Convert.ToString(value, Globalization.CultureInfo.InvariantCulture)
             command.Parameters.AddWithValue(name, If(value, DBNull.Value))
         End Sub
     End Class

@@ -45,6 +45,13 @@ Public Class AdapterTests
         ds.groups.Rows.Add("g3", "three")
         ds.groups.FindByid("g1").name = "once"
         Assert.Equal(2, adapter.Update(ds.groups.Select("", "", DataViewRowState.Added Or DataViewRowState.ModifiedCurrent)))
+        ds.EnforceConstraints = False
+        Dim unnamed As DataRow = ds.groups.Rows.Add("g4", DBNull.Value)
+        Assert.Equal(1, adapter.Update(unnamed))
+        unnamed("id") = "g5"
+        Assert.Equal(1, adapter.Update(unnamed))
+        unnamed.Delete()
+        Assert.Equal(1, adapter.Update(unnamed))
 
         Dim read As New TectonicDataSet.groupsDataTable()
         Assert.Equal(2, adapter.Fill(read))
@@ -77,6 +84,13 @@ Public Class AdapterTests
         Assert.Equal(2, adapter.Update(ds.globals))
         ds.globals.FindByname("root").type = 8
         Assert.Equal(1, adapter.Update(ds.globals.FindByname("root")))
+        ds.EnforceConstraints = False
+        Dim unset As DataRow = ds.globals.Rows.Add("empty", DBNull.Value, DBNull.Value)
+        Assert.Equal(1, adapter.Update(unset))
+        unset("name") = "blank"
+        Assert.Equal(1, adapter.Update(unset))
+        unset.Delete()
+        Assert.Equal(1, adapter.Update(unset))
 
         Dim read As TectonicDataSet.globalsDataTable = adapter.GetData()
         Assert.Equal(1, read.Count)

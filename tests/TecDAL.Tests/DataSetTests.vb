@@ -33,6 +33,10 @@ Public Class DataSetTests
         Assert.Equal("Backup", ds.tasks.FindByid("t1").name)
         Assert.Equal("path", ds.global_lookup.FindByno(7).name)
         Assert.Throws(Of ConstraintException)(Sub() ds.actions.AddactionsRow(ds.tasks(0), "a1", 1, 0, 0, Nothing, Nothing, Nothing, Nothing, Nothing, 1))
+        ' New task variables keep numbers below zero, so a number the database assigns fits beside them.
+        ds.task_variables.Addtask_variablesRow(ds.tasks(0), "source", "/srv")
+        ds.task_variables.Addtask_variablesRow(ds.tasks(0), "keep", "7")
+        ds.task_variables(0)(ds.task_variables.noColumn) = 1L
     End Sub
 
     <Fact>
