@@ -354,17 +354,17 @@ Partial Public Class TectonicDataSet
     Partial Public Class historyDataTable
         Inherits Global.System.Data.TypedTableBase(Of historyRow)
         
-        Private _noColumn2 As Global.System.Data.DataColumn
+        Private _noColumn As Global.System.Data.DataColumn
         
         Private _taskIdColumn As Global.System.Data.DataColumn
         
         Private _entryTypeColumn As Global.System.Data.DataColumn
         
-        Private _messageColumn2 As Global.System.Data.DataColumn
+        Private _messageColumn As Global.System.Data.DataColumn
         
         Private _dateEntryDateColumn As Global.System.Data.DataColumn
         
-        Private _statusColumn2 As Global.System.Data.DataColumn
+        Private _statusColumn As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -380,7 +380,7 @@ Partial Public Class TectonicDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property noColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._noColumn2
+                Return Me._noColumn
             End Get
         End Property
         
@@ -404,7 +404,7 @@ Partial Public Class TectonicDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property messageColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._messageColumn2
+                Return Me._messageColumn
             End Get
         End Property
         
@@ -420,7 +420,7 @@ Partial Public Class TectonicDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property statusColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._statusColumn2
+                Return Me._statusColumn
             End Get
         End Property
         
@@ -495,12 +495,12 @@ Partial Public Class TectonicDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub BindColumns()
-            Me._noColumn2 = MyBase.Columns("no")
+            Me._noColumn = MyBase.Columns("no")
             Me._taskIdColumn = MyBase.Columns("task_id")
             Me._entryTypeColumn = MyBase.Columns("entry_type")
-            Me._messageColumn2 = MyBase.Columns("message")
+            Me._messageColumn = MyBase.Columns("message")
             Me._dateEntryDateColumn = MyBase.Columns("date_entry_date")
-            Me._statusColumn2 = MyBase.Columns("status")
+            Me._statusColumn = MyBase.Columns("status")
         End Sub
         
     End Class

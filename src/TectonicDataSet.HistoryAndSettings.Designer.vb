@@ -7,26 +7,26 @@ Partial Public Class TectonicDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitColumns()
-            Me._noColumn2 = New Global.System.Data.DataColumn("no", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._noColumn2)
+            Me._noColumn = New Global.System.Data.DataColumn("no", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._noColumn)
             Me._taskIdColumn = New Global.System.Data.DataColumn("task_id", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._taskIdColumn)
             Me._entryTypeColumn = New Global.System.Data.DataColumn("entry_type", GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._entryTypeColumn)
-            Me._messageColumn2 = New Global.System.Data.DataColumn("message", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._messageColumn2)
+            Me._messageColumn = New Global.System.Data.DataColumn("message", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._messageColumn)
             Me._dateEntryDateColumn = New Global.System.Data.DataColumn("date_entry_date", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._dateEntryDateColumn)
-            Me._statusColumn2 = New Global.System.Data.DataColumn("status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._statusColumn2)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._noColumn2}, true))
-            Me._noColumn2.AllowDBNull = false
-            Me._noColumn2.Unique = true
+            Me._statusColumn = New Global.System.Data.DataColumn("status", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._statusColumn)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me._noColumn}, true))
+            Me._noColumn.AllowDBNull = false
+            Me._noColumn.Unique = true
             Me._taskIdColumn.AllowDBNull = false
             Me._entryTypeColumn.AllowDBNull = false
-            Me._messageColumn2.AllowDBNull = false
+            Me._messageColumn.AllowDBNull = false
             Me._dateEntryDateColumn.AllowDBNull = false
-            Me._statusColumn2.AllowDBNull = false
+            Me._statusColumn.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -30,7 +30,7 @@ Partial Public Class TectonicDataSet
         
         Private _variableValueColumn As Global.System.Data.DataColumn
         
-        Private _noColumn3 As Global.System.Data.DataColumn
+        Private _noColumn As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -70,7 +70,7 @@ Partial Public Class TectonicDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
         Public ReadOnly Property noColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._noColumn3
+                Return Me._noColumn
             End Get
         End Property
         
@@ -148,7 +148,7 @@ Partial Public Class TectonicDataSet
             Me._taskIdColumn = MyBase.Columns(Global.StringResolver.DecodeString(1409516847))
             Me._variableNameColumn = MyBase.Columns(Global.StringResolver.DecodeString(1409516478))
             Me._variableValueColumn = MyBase.Columns(Global.StringResolver.DecodeString(1409516458))
-            Me._noColumn3 = MyBase.Columns(Global.StringResolver.DecodeString(1409515775))
+            Me._noColumn = MyBase.Columns(Global.StringResolver.DecodeString(1409515775))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
@@ -160,17 +160,17 @@ Partial Public Class TectonicDataSet
             MyBase.Columns.Add(Me._variableNameColumn)
             Me._variableValueColumn = New Global.System.Data.DataColumn(Global.StringResolver.DecodeString(1409516458), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._variableValueColumn)
-            Me._noColumn3 = New Global.System.Data.DataColumn(Global.StringResolver.DecodeString(1409515775), GetType(Long), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._noColumn3)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint(Global.StringResolver.DecodeString(1409517286), New Global.System.Data.DataColumn() {Me._noColumn3}, true))
+            Me._noColumn = New Global.System.Data.DataColumn(Global.StringResolver.DecodeString(1409515775), GetType(Long), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._noColumn)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint(Global.StringResolver.DecodeString(1409517286), New Global.System.Data.DataColumn() {Me._noColumn}, true))
             Me._taskIdColumn.AllowDBNull = false
             Me._variableNameColumn.AllowDBNull = false
             Me._variableValueColumn.AllowDBNull = false
-            Me._noColumn3.AutoIncrement = true
-            Me._noColumn3.AutoIncrementSeed = -1
-            Me._noColumn3.AutoIncrementStep = -1
-            Me._noColumn3.AllowDBNull = false
-            Me._noColumn3.Unique = true
+            Me._noColumn.AutoIncrement = true
+            Me._noColumn.AutoIncrementSeed = -1
+            Me._noColumn.AutoIncrementStep = -1
+            Me._noColumn.AllowDBNull = false
+            Me._noColumn.Unique = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _

@@ -51,7 +51,7 @@ Partial Public Class TectonicDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property triggers_whenColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._tasksColumn8
+                Return Me._triggersWhenColumn
             End Get
         End Property
         
@@ -130,14 +130,14 @@ Partial Public Class TectonicDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me._idColumn2 = Me.Columns(StringResolver.DecodeString(1409515600))
+            Me._idColumn = Me.Columns(StringResolver.DecodeString(1409515600))
             Me._groupIdColumn = Me.Columns(StringResolver.DecodeString(1409518886))
             Me._isWaitBetweenActionsColumn = Me.Columns(StringResolver.DecodeString(1409518871))
             Me._dateLastTimeRunColumn = Me.Columns(StringResolver.DecodeString(1409518965))
             Me._lastTimeRunResultColumn = Me.Columns(StringResolver.DecodeString(1409518956))
             Me._dateNexttimeRunColumn = Me.Columns(StringResolver.DecodeString(1409518913))
             Me._nameDataColumn = Me.Columns(StringResolver.DecodeString(1409515750))
-            Me._tasksColumn8 = Me.Columns(StringResolver.DecodeString(1409519289))
+            Me._triggersWhenColumn = Me.Columns(StringResolver.DecodeString(1409519289))
             Me._isEnablesColumn = Me.Columns(StringResolver.DecodeString(1409519253))
             Me._breakOnFailColumn = Me.Columns(StringResolver.DecodeString(1409519236))
         End Sub
@@ -145,8 +145,8 @@ Partial Public Class TectonicDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me._idColumn2 = New Global.System.Data.DataColumn(StringResolver.DecodeString(1409515600), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._idColumn2)
+            Me._idColumn = New Global.System.Data.DataColumn(StringResolver.DecodeString(1409515600), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._idColumn)
             Me._groupIdColumn = New Global.System.Data.DataColumn(StringResolver.DecodeString(1409518886), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._groupIdColumn)
             Me._isWaitBetweenActionsColumn = New Global.System.Data.DataColumn(StringResolver.DecodeString(1409518871), GetType(Long), Nothing, Global.System.Data.MappingType.Element)
@@ -159,18 +159,18 @@ Partial Public Class TectonicDataSet
             MyBase.Columns.Add(Me._dateNexttimeRunColumn)
             Me._nameDataColumn = New Global.System.Data.DataColumn(StringResolver.DecodeString(1409515750), GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._nameDataColumn)
-            Me._tasksColumn8 = New Global.System.Data.DataColumn(StringResolver.DecodeString(1409519289), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me._tasksColumn8)
+            Me._triggersWhenColumn = New Global.System.Data.DataColumn(StringResolver.DecodeString(1409519289), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me._triggersWhenColumn)
             Me._isEnablesColumn = New Global.System.Data.DataColumn(StringResolver.DecodeString(1409519253), GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._isEnablesColumn)
             Me._breakOnFailColumn = New Global.System.Data.DataColumn(StringResolver.DecodeString(1409519236), GetType(Long), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me._breakOnFailColumn)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint(StringResolver.DecodeString(1409517286), New Global.System.Data.DataColumn() {Me._idColumn2}, true))
-            Me._idColumn2.AllowDBNull = false
-            Me._idColumn2.Unique = true
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint(StringResolver.DecodeString(1409517286), New Global.System.Data.DataColumn() {Me._idColumn}, true))
+            Me._idColumn.AllowDBNull = false
+            Me._idColumn.Unique = true
             Me._isWaitBetweenActionsColumn.AllowDBNull = false
             Me._nameDataColumn.AllowDBNull = false
-            Me._tasksColumn8.AllowDBNull = false
+            Me._triggersWhenColumn.AllowDBNull = false
             Me._isEnablesColumn.AllowDBNull = false
         End Sub
         

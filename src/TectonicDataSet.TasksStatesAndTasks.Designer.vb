@@ -395,7 +395,7 @@ Partial Public Class TectonicDataSet
     Partial Public Class tasksDataTable
         Inherits Global.System.Data.TypedTableBase(Of tasksRow)
         
-        Private _idColumn2 As Global.System.Data.DataColumn
+        Private _idColumn As Global.System.Data.DataColumn
         
         Private _groupIdColumn As Global.System.Data.DataColumn
         
@@ -409,7 +409,7 @@ Partial Public Class TectonicDataSet
         
         Private _nameDataColumn As Global.System.Data.DataColumn
         
-        Private _tasksColumn8 As Global.System.Data.DataColumn
+        Private _triggersWhenColumn As Global.System.Data.DataColumn
         
         Private _isEnablesColumn As Global.System.Data.DataColumn
         
@@ -441,7 +441,7 @@ Partial Public Class TectonicDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
             Get
-                Return Me._idColumn2
+                Return Me._idColumn
             End Get
         End Property
         
