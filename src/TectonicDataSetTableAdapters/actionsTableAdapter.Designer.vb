@@ -142,159 +142,159 @@ Namespace TectonicDataSetTableAdapters
             param.SourceColumn = "task_id"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._adapter.DeleteCommand.Parameters.Add(param)
-            Dim param1 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param1.ParameterName = "Original_action_id"
-            param1.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param1.IsNullable = true
-            param1.SourceColumn = "action_id"
-            param1.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param1)
-            Dim param2 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "Original_action_type"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param2.IsNullable = true
-            param2.SourceColumn = "action_type"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param2)
-            Dim param3 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param3.ParameterName = "Original_is_inactive"
-            param3.DbType = Global.System.Data.DbType.Int64
-            param3.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param3.IsNullable = true
-            param3.SourceColumn = "is_inactive"
-            param3.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param3)
-            Dim param4 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param4.ParameterName = "IsNull_result"
-            param4.DbType = Global.System.Data.DbType.Int32
-            param4.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
-            param4.IsNullable = true
-            param4.SourceColumn = "result"
-            param4.SourceVersion = Global.System.Data.DataRowVersion.Original
-            param4.SourceColumnNullMapping = true
-            Me._adapter.DeleteCommand.Parameters.Add(param4)
-            Dim param5 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param5.ParameterName = "Original_result"
-            param5.DbType = Global.System.Data.DbType.Int64
-            param5.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param5.IsNullable = true
-            param5.SourceColumn = "result"
-            param5.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param5)
-            Dim param6 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param6.ParameterName = "IsNull_description"
-            param6.DbType = Global.System.Data.DbType.Int32
-            param6.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
-            param6.IsNullable = true
-            param6.SourceColumn = "description"
-            param6.SourceVersion = Global.System.Data.DataRowVersion.Original
-            param6.SourceColumnNullMapping = true
-            Me._adapter.DeleteCommand.Parameters.Add(param6)
-            Dim param7 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param7.ParameterName = "Original_description"
-            param7.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param7.IsNullable = true
-            param7.SourceColumn = "description"
-            param7.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param7)
-            Dim param8 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param8.ParameterName = "IsNull_execution_precedence"
-            param8.DbType = Global.System.Data.DbType.Int32
-            param8.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
-            param8.IsNullable = true
-            param8.SourceColumn = "execution_precedence"
-            param8.SourceVersion = Global.System.Data.DataRowVersion.Original
-            param8.SourceColumnNullMapping = true
-            Me._adapter.DeleteCommand.Parameters.Add(param8)
-            Dim param9 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param9.ParameterName = "Original_execution_precedence"
-            param9.DbType = Global.System.Data.DbType.Int64
-            param9.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param9.IsNullable = true
-            param9.SourceColumn = "execution_precedence"
-            param9.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param9)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_action_id"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "action_id"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_action_type"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "action_type"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_is_inactive"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "is_inactive"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_result"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
+            param.IsNullable = true
+            param.SourceColumn = "result"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_result"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "result"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_description"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
+            param.IsNullable = true
+            param.SourceColumn = "description"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_description"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "description"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_execution_precedence"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
+            param.IsNullable = true
+            param.SourceColumn = "execution_precedence"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_execution_precedence"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "execution_precedence"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Devart.Data.SQLite.SQLiteCommand()
             Me._adapter.InsertCommand.Connection = Me.GetConnection()
             Me._adapter.InsertCommand.CommandText = "INSERT INTO `actions` (`task_id`, `action_id`, `action_type`, `is_inactive`, `res"& _ 
                 "ult`, `input`, `output`, `shape`, `description`, `ExceptionsManager`, `execution_"& _ 
                 "precedence`) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            Dim param10 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param10.ParameterName = "task_id"
-            param10.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param10.IsNullable = true
-            param10.SourceColumn = "task_id"
-            Me._adapter.InsertCommand.Parameters.Add(param10)
-            Dim param11 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param11.ParameterName = "action_id"
-            param11.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param11.IsNullable = true
-            param11.SourceColumn = "action_id"
-            Me._adapter.InsertCommand.Parameters.Add(param11)
-            Dim param12 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param12.ParameterName = "action_type"
-            param12.DbType = Global.System.Data.DbType.Int64
-            param12.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param12.IsNullable = true
-            param12.SourceColumn = "action_type"
-            Me._adapter.InsertCommand.Parameters.Add(param12)
-            Dim param13 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param13.ParameterName = "is_inactive"
-            param13.DbType = Global.System.Data.DbType.Int64
-            param13.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param13.IsNullable = true
-            param13.SourceColumn = "is_inactive"
-            Me._adapter.InsertCommand.Parameters.Add(param13)
-            Dim param14 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param14.ParameterName = "result"
-            param14.DbType = Global.System.Data.DbType.Int64
-            param14.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param14.IsNullable = true
-            param14.SourceColumn = "result"
-            Me._adapter.InsertCommand.Parameters.Add(param14)
-            Dim param15 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param15.ParameterName = "input"
-            param15.DbType = Global.System.Data.DbType.Binary
-            param15.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
-            param15.IsNullable = true
-            param15.SourceColumn = "input"
-            Me._adapter.InsertCommand.Parameters.Add(param15)
-            Dim param16 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param16.ParameterName = "output"
-            param16.DbType = Global.System.Data.DbType.Binary
-            param16.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
-            param16.IsNullable = true
-            param16.SourceColumn = "output"
-            Me._adapter.InsertCommand.Parameters.Add(param16)
-            Dim param17 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param17.ParameterName = "shape"
-            param17.DbType = Global.System.Data.DbType.Binary
-            param17.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
-            param17.IsNullable = true
-            param17.SourceColumn = "shape"
-            Me._adapter.InsertCommand.Parameters.Add(param17)
-            Dim param18 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param18.ParameterName = "description"
-            param18.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param18.IsNullable = true
-            param18.SourceColumn = "description"
-            Me._adapter.InsertCommand.Parameters.Add(param18)
-            Dim param19 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param19.ParameterName = "ExceptionsManager"
-            param19.DbType = Global.System.Data.DbType.Binary
-            param19.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
-            param19.IsNullable = true
-            param19.SourceColumn = "ExceptionsManager"
-            Me._adapter.InsertCommand.Parameters.Add(param19)
-            Dim param20 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param20.ParameterName = "execution_precedence"
-            param20.DbType = Global.System.Data.DbType.Int64
-            param20.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param20.IsNullable = true
-            param20.SourceColumn = "execution_precedence"
-            Me._adapter.InsertCommand.Parameters.Add(param20)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "task_id"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "task_id"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "action_id"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "action_id"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "action_type"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "action_type"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "is_inactive"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "is_inactive"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "result"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "result"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "input"
+            param.DbType = Global.System.Data.DbType.Binary
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
+            param.IsNullable = true
+            param.SourceColumn = "input"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "output"
+            param.DbType = Global.System.Data.DbType.Binary
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
+            param.IsNullable = true
+            param.SourceColumn = "output"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "shape"
+            param.DbType = Global.System.Data.DbType.Binary
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
+            param.IsNullable = true
+            param.SourceColumn = "shape"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "description"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "description"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "ExceptionsManager"
+            param.DbType = Global.System.Data.DbType.Binary
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
+            param.IsNullable = true
+            param.SourceColumn = "ExceptionsManager"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "execution_precedence"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "execution_precedence"
+            Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Devart.Data.SQLite.SQLiteCommand()
             Me._adapter.UpdateCommand.Connection = Me.GetConnection()
             Me._adapter.UpdateCommand.CommandText = "UPDATE `actions` SET `task_id` = ?, `action_id` = ?, `action_type` = ?, `is_inact"& _ 
@@ -305,160 +305,160 @@ Namespace TectonicDataSetTableAdapters
                 "IS NULL) OR (`description` = ?))) AND ((? = 1 AND `execution_precedence` IS NULL"& _ 
                 ") OR (`execution_precedence` = ?)))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
-            Dim param21 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param21.ParameterName = "task_id"
-            param21.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param21.IsNullable = true
-            param21.SourceColumn = "task_id"
-            Me._adapter.UpdateCommand.Parameters.Add(param21)
-            Dim param22 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param22.ParameterName = "action_id"
-            param22.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param22.IsNullable = true
-            param22.SourceColumn = "action_id"
-            Me._adapter.UpdateCommand.Parameters.Add(param22)
-            Dim param23 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param23.ParameterName = "action_type"
-            param23.DbType = Global.System.Data.DbType.Int64
-            param23.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param23.IsNullable = true
-            param23.SourceColumn = "action_type"
-            Me._adapter.UpdateCommand.Parameters.Add(param23)
-            Dim param24 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param24.ParameterName = "is_inactive"
-            param24.DbType = Global.System.Data.DbType.Int64
-            param24.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param24.IsNullable = true
-            param24.SourceColumn = "is_inactive"
-            Me._adapter.UpdateCommand.Parameters.Add(param24)
-            Dim param25 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param25.ParameterName = "result"
-            param25.DbType = Global.System.Data.DbType.Int64
-            param25.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param25.IsNullable = true
-            param25.SourceColumn = "result"
-            Me._adapter.UpdateCommand.Parameters.Add(param25)
-            Dim param26 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param26.ParameterName = "input"
-            param26.DbType = Global.System.Data.DbType.Binary
-            param26.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
-            param26.IsNullable = true
-            param26.SourceColumn = "input"
-            Me._adapter.UpdateCommand.Parameters.Add(param26)
-            Dim param27 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param27.ParameterName = "output"
-            param27.DbType = Global.System.Data.DbType.Binary
-            param27.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
-            param27.IsNullable = true
-            param27.SourceColumn = "output"
-            Me._adapter.UpdateCommand.Parameters.Add(param27)
-            Dim param28 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param28.ParameterName = "shape"
-            param28.DbType = Global.System.Data.DbType.Binary
-            param28.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
-            param28.IsNullable = true
-            param28.SourceColumn = "shape"
-            Me._adapter.UpdateCommand.Parameters.Add(param28)
-            Dim param29 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param29.ParameterName = "description"
-            param29.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param29.IsNullable = true
-            param29.SourceColumn = "description"
-            Me._adapter.UpdateCommand.Parameters.Add(param29)
-            Dim param30 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param30.ParameterName = "ExceptionsManager"
-            param30.DbType = Global.System.Data.DbType.Binary
-            param30.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
-            param30.IsNullable = true
-            param30.SourceColumn = "ExceptionsManager"
-            Me._adapter.UpdateCommand.Parameters.Add(param30)
-            Dim param31 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param31.ParameterName = "execution_precedence"
-            param31.DbType = Global.System.Data.DbType.Int64
-            param31.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param31.IsNullable = true
-            param31.SourceColumn = "execution_precedence"
-            Me._adapter.UpdateCommand.Parameters.Add(param31)
-            Dim param32 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param32.ParameterName = "Original_task_id"
-            param32.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param32.IsNullable = true
-            param32.SourceColumn = "task_id"
-            param32.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param32)
-            Dim param33 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param33.ParameterName = "Original_action_id"
-            param33.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param33.IsNullable = true
-            param33.SourceColumn = "action_id"
-            param33.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param33)
-            Dim param34 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param34.ParameterName = "Original_action_type"
-            param34.DbType = Global.System.Data.DbType.Int64
-            param34.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param34.IsNullable = true
-            param34.SourceColumn = "action_type"
-            param34.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param34)
-            Dim param35 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param35.ParameterName = "Original_is_inactive"
-            param35.DbType = Global.System.Data.DbType.Int64
-            param35.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param35.IsNullable = true
-            param35.SourceColumn = "is_inactive"
-            param35.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param35)
-            Dim param36 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param36.ParameterName = "IsNull_result"
-            param36.DbType = Global.System.Data.DbType.Int32
-            param36.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
-            param36.IsNullable = true
-            param36.SourceColumn = "result"
-            param36.SourceVersion = Global.System.Data.DataRowVersion.Original
-            param36.SourceColumnNullMapping = true
-            Me._adapter.UpdateCommand.Parameters.Add(param36)
-            Dim param37 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param37.ParameterName = "Original_result"
-            param37.DbType = Global.System.Data.DbType.Int64
-            param37.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param37.IsNullable = true
-            param37.SourceColumn = "result"
-            param37.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param37)
-            Dim param38 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param38.ParameterName = "IsNull_description"
-            param38.DbType = Global.System.Data.DbType.Int32
-            param38.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
-            param38.IsNullable = true
-            param38.SourceColumn = "description"
-            param38.SourceVersion = Global.System.Data.DataRowVersion.Original
-            param38.SourceColumnNullMapping = true
-            Me._adapter.UpdateCommand.Parameters.Add(param38)
-            Dim param39 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param39.ParameterName = "Original_description"
-            param39.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
-            param39.IsNullable = true
-            param39.SourceColumn = "description"
-            param39.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param39)
-            Dim param40 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param40.ParameterName = "IsNull_execution_precedence"
-            param40.DbType = Global.System.Data.DbType.Int32
-            param40.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
-            param40.IsNullable = true
-            param40.SourceColumn = "execution_precedence"
-            param40.SourceVersion = Global.System.Data.DataRowVersion.Original
-            param40.SourceColumnNullMapping = true
-            Me._adapter.UpdateCommand.Parameters.Add(param40)
-            Dim param41 As Devart.Data.SQLite.SQLiteParameter = New Devart.Data.SQLite.SQLiteParameter()
-            param41.ParameterName = "Original_execution_precedence"
-            param41.DbType = Global.System.Data.DbType.Int64
-            param41.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
-            param41.IsNullable = true
-            param41.SourceColumn = "execution_precedence"
-            param41.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param41)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "task_id"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "task_id"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "action_id"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "action_id"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "action_type"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "action_type"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "is_inactive"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "is_inactive"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "result"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "result"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "input"
+            param.DbType = Global.System.Data.DbType.Binary
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
+            param.IsNullable = true
+            param.SourceColumn = "input"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "output"
+            param.DbType = Global.System.Data.DbType.Binary
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
+            param.IsNullable = true
+            param.SourceColumn = "output"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "shape"
+            param.DbType = Global.System.Data.DbType.Binary
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
+            param.IsNullable = true
+            param.SourceColumn = "shape"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "description"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "description"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "ExceptionsManager"
+            param.DbType = Global.System.Data.DbType.Binary
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Blob
+            param.IsNullable = true
+            param.SourceColumn = "ExceptionsManager"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "execution_precedence"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "execution_precedence"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_task_id"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "task_id"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_action_id"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "action_id"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_action_type"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "action_type"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_is_inactive"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "is_inactive"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_result"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
+            param.IsNullable = true
+            param.SourceColumn = "result"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_result"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "result"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_description"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
+            param.IsNullable = true
+            param.SourceColumn = "description"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_description"
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Text
+            param.IsNullable = true
+            param.SourceColumn = "description"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "IsNull_execution_precedence"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int32
+            param.IsNullable = true
+            param.SourceColumn = "execution_precedence"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Devart.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "Original_execution_precedence"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SQLiteType = Devart.Data.SQLite.SQLiteType.Int64
+            param.IsNullable = true
+            param.SourceColumn = "execution_precedence"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
