@@ -330,25 +330,25 @@ Namespace TectonicDataSetTableAdapters
             If (Original_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_name")
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(0),Global.Devart.Common.DbParameterBase).Value = CType(Original_name,String)
+                Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_name,String)
             End If
             If (Original_value Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_value")
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(1),Global.Devart.Common.DbParameterBase).Value = CType(Original_value,String)
+                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_value,String)
             End If
-            CType(Me.Adapter.DeleteCommand.Parameters(2),Global.Devart.Common.DbParameterBase).Value = CType(Original_type,Long)
+            Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_type,Long)
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
             If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
                 Me.Adapter.DeleteCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.DeleteCommand,Global.Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.DeleteCommand.Connection,Global.Devart.Common.DbConnectionBase).Close
+                    Me.Adapter.DeleteCommand.Connection.Close
                 End If
             End Try
         End Function
@@ -361,25 +361,25 @@ Namespace TectonicDataSetTableAdapters
             If (name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("name")
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(0),Global.Devart.Common.DbParameterBase).Value = CType(name,String)
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(name,String)
             End If
             If (value Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("value")
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(1),Global.Devart.Common.DbParameterBase).Value = CType(value,String)
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(value,String)
             End If
-            CType(Me.Adapter.InsertCommand.Parameters(2),Global.Devart.Common.DbParameterBase).Value = CType(type,Long)
+            Me.Adapter.InsertCommand.Parameters(2).Value = CType(type,Long)
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
                 Me.Adapter.InsertCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.InsertCommand,Global.Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.InsertCommand.Connection,Global.Devart.Common.DbConnectionBase).Close
+                    Me.Adapter.InsertCommand.Connection.Close
                 End If
             End Try
         End Function
@@ -392,36 +392,36 @@ Namespace TectonicDataSetTableAdapters
             If (name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("name")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(0),Global.Devart.Common.DbParameterBase).Value = CType(name,String)
+                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(name,String)
             End If
             If (value Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("value")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(1),Global.Devart.Common.DbParameterBase).Value = CType(value,String)
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(value,String)
             End If
-            CType(Me.Adapter.UpdateCommand.Parameters(2),Global.Devart.Common.DbParameterBase).Value = CType(type,Long)
+            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(type,Long)
             If (Original_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_name")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(3),Global.Devart.Common.DbParameterBase).Value = CType(Original_name,String)
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Original_name,String)
             End If
             If (Original_value Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_value")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(4),Global.Devart.Common.DbParameterBase).Value = CType(Original_value,String)
+                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Original_value,String)
             End If
-            CType(Me.Adapter.UpdateCommand.Parameters(5),Global.Devart.Common.DbParameterBase).Value = CType(Original_type,Long)
+            Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Original_type,Long)
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
             If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
                 Me.Adapter.UpdateCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.UpdateCommand,Global.Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.UpdateCommand.Connection,Global.Devart.Common.DbConnectionBase).Close
+                    Me.Adapter.UpdateCommand.Connection.Close
                 End If
             End Try
         End Function

@@ -281,12 +281,12 @@ Namespace TectonicDataSetTableAdapters
             If (Original_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_id")
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(0),Global.Devart.Common.DbParameterBase).Value = CType(Original_id,String)
+                Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_id,String)
             End If
             If (Original_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_name")
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(1),Global.Devart.Common.DbParameterBase).Value = CType(Original_name,String)
+                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_name,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
             If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -294,11 +294,11 @@ Namespace TectonicDataSetTableAdapters
                 Me.Adapter.DeleteCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.DeleteCommand,Global.Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.DeleteCommand.Connection,Global.Devart.Common.DbConnectionBase).Close
+                    Me.Adapter.DeleteCommand.Connection.Close
                 End If
             End Try
         End Function
@@ -311,12 +311,12 @@ Namespace TectonicDataSetTableAdapters
             If (id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("id")
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(0),Global.Devart.Common.DbParameterBase).Value = CType(id,String)
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(id,String)
             End If
             If (name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("name")
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(1),Global.Devart.Common.DbParameterBase).Value = CType(name,String)
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(name,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -324,11 +324,11 @@ Namespace TectonicDataSetTableAdapters
                 Me.Adapter.InsertCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.InsertCommand,Global.Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.InsertCommand.Connection,Global.Devart.Common.DbConnectionBase).Close
+                    Me.Adapter.InsertCommand.Connection.Close
                 End If
             End Try
         End Function
@@ -341,22 +341,22 @@ Namespace TectonicDataSetTableAdapters
             If (id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("id")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(0),Global.Devart.Common.DbParameterBase).Value = CType(id,String)
+                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(id,String)
             End If
             If (name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("name")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(1),Global.Devart.Common.DbParameterBase).Value = CType(name,String)
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(name,String)
             End If
             If (Original_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_id")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(2),Global.Devart.Common.DbParameterBase).Value = CType(Original_id,String)
+                Me.Adapter.UpdateCommand.Parameters(2).Value = CType(Original_id,String)
             End If
             If (Original_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_name")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(3),Global.Devart.Common.DbParameterBase).Value = CType(Original_name,String)
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Original_name,String)
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
             If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -364,11 +364,11 @@ Namespace TectonicDataSetTableAdapters
                 Me.Adapter.UpdateCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.UpdateCommand,Global.Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.UpdateCommand.Connection,Global.Devart.Common.DbConnectionBase).Close
+                    Me.Adapter.UpdateCommand.Connection.Close
                 End If
             End Try
         End Function

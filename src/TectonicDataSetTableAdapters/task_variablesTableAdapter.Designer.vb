@@ -323,30 +323,30 @@ Namespace TectonicDataSetTableAdapters
             If (Original_task_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_task_id")
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(0),Global.Devart.Common.DbParameterBase).Value = CType(Original_task_id,String)
+                Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_task_id,String)
             End If
             If (Original_variable_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_variable_name")
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(1),Global.Devart.Common.DbParameterBase).Value = CType(Original_variable_name,String)
+                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_variable_name,String)
             End If
             If (Original_variable_value Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_variable_value")
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(2),Global.Devart.Common.DbParameterBase).Value = CType(Original_variable_value,String)
+                Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_variable_value,String)
             End If
-            CType(Me.Adapter.DeleteCommand.Parameters(3),Global.Devart.Common.DbParameterBase).Value = CType(Original_no,Long)
+            Me.Adapter.DeleteCommand.Parameters(3).Value = CType(Original_no,Long)
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
             If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
                 Me.Adapter.DeleteCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.DeleteCommand,Global.Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.DeleteCommand.Connection,Global.Devart.Common.DbConnectionBase).[Close]
+                    Me.Adapter.DeleteCommand.Connection.Close
                 End If
             End Try
         End Function
@@ -359,30 +359,30 @@ Namespace TectonicDataSetTableAdapters
             If (task_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("task_id")
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(0),Global.Devart.Common.DbParameterBase).Value = CType(task_id,String)
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(task_id,String)
             End If
             If (variable_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("variable_name")
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(1),Global.Devart.Common.DbParameterBase).Value = CType(variable_name,String)
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(variable_name,String)
             End If
             If (variable_value Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("variable_value")
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(2),Global.Devart.Common.DbParameterBase).Value = CType(variable_value,String)
+                Me.Adapter.InsertCommand.Parameters(2).Value = CType(variable_value,String)
             End If
-            CType(Me.Adapter.InsertCommand.Parameters(3),Global.Devart.Common.DbParameterBase).Value = CType(no,Long)
+            Me.Adapter.InsertCommand.Parameters(3).Value = CType(no,Long)
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
                 Me.Adapter.InsertCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.InsertCommand,Global.Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.InsertCommand.Connection,Global.Devart.Common.DbConnectionBase).[Close]
+                    Me.Adapter.InsertCommand.Connection.Close
                 End If
             End Try
         End Function
@@ -395,46 +395,46 @@ Namespace TectonicDataSetTableAdapters
             If (task_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("task_id")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(0),Global.Devart.Common.DbParameterBase).Value = CType(task_id,String)
+                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(task_id,String)
             End If
             If (variable_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("variable_name")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(1),Global.Devart.Common.DbParameterBase).Value = CType(variable_name,String)
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(variable_name,String)
             End If
             If (variable_value Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("variable_value")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(2),Global.Devart.Common.DbParameterBase).Value = CType(variable_value,String)
+                Me.Adapter.UpdateCommand.Parameters(2).Value = CType(variable_value,String)
             End If
-            CType(Me.Adapter.UpdateCommand.Parameters(3),Global.Devart.Common.DbParameterBase).Value = CType(no,Long)
+            Me.Adapter.UpdateCommand.Parameters(3).Value = CType(no,Long)
             If (Original_task_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_task_id")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(4),Global.Devart.Common.DbParameterBase).Value = CType(Original_task_id,String)
+                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Original_task_id,String)
             End If
             If (Original_variable_name Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_variable_name")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(5),Global.Devart.Common.DbParameterBase).Value = CType(Original_variable_name,String)
+                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Original_variable_name,String)
             End If
             If (Original_variable_value Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_variable_value")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(6),Global.Devart.Common.DbParameterBase).Value = CType(Original_variable_value,String)
+                Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Original_variable_value,String)
             End If
-            CType(Me.Adapter.UpdateCommand.Parameters(7),Global.Devart.Common.DbParameterBase).Value = CType(Original_no,Long)
+            Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Original_no,Long)
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
             If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
                 Me.Adapter.UpdateCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.UpdateCommand,Global.Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.UpdateCommand.Connection,Global.Devart.Common.DbConnectionBase).[Close]
+                    Me.Adapter.UpdateCommand.Connection.Close
                 End If
             End Try
         End Function

@@ -673,60 +673,60 @@ Namespace TectonicDataSetTableAdapters
 			If (Original_id Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("Original_id")
 			Else
-				CType(Me.Adapter.DeleteCommand.Parameters(0),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_id,String)
+				Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_id,String)
 			End If
 			If (Original_group_id Is Nothing) Then
 				' Example: Original_group_id Nothing sets index 1 to 1 and index 2 to DBNull, so
 				' only a row with NULL group_id matches. "g1" sets 0 and "g1", so only an equal
 				' value matches.
-				CType(Me.Adapter.DeleteCommand.Parameters(1),Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
-				CType(Me.Adapter.DeleteCommand.Parameters(2),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.DeleteCommand.Parameters(1).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(2).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.DeleteCommand.Parameters(1),Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
-				CType(Me.Adapter.DeleteCommand.Parameters(2),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_group_id,String)
+				Me.Adapter.DeleteCommand.Parameters(1).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_group_id,String)
 			End If
 			' A Long cannot be Nothing, so this column is always compared by value.
-			CType(Me.Adapter.DeleteCommand.Parameters(3),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_is_wait_between_actions,Long)
+			Me.Adapter.DeleteCommand.Parameters(3).Value = CType(Original_is_wait_between_actions,Long)
 			If (Original_date_last_time_run Is Nothing) Then
-				CType(Me.Adapter.DeleteCommand.Parameters(4),Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
-				CType(Me.Adapter.DeleteCommand.Parameters(5),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.DeleteCommand.Parameters(4).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(5).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.DeleteCommand.Parameters(4),Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
-				CType(Me.Adapter.DeleteCommand.Parameters(5),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_date_last_time_run,String)
+				Me.Adapter.DeleteCommand.Parameters(4).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(5).Value = CType(Original_date_last_time_run,String)
 			End If
 			If (Original_last_time_run_result Is Nothing) Then
-				CType(Me.Adapter.DeleteCommand.Parameters(6),Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
-				CType(Me.Adapter.DeleteCommand.Parameters(7),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.DeleteCommand.Parameters(6).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(7).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.DeleteCommand.Parameters(6),Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
-				CType(Me.Adapter.DeleteCommand.Parameters(7),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_last_time_run_result,String)
+				Me.Adapter.DeleteCommand.Parameters(6).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(7).Value = CType(Original_last_time_run_result,String)
 			End If
 			If (Original_date_nexttime_run Is Nothing) Then
-				CType(Me.Adapter.DeleteCommand.Parameters(8),Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
-				CType(Me.Adapter.DeleteCommand.Parameters(9),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.DeleteCommand.Parameters(8).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(9).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.DeleteCommand.Parameters(8),Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
-				CType(Me.Adapter.DeleteCommand.Parameters(9),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_date_nexttime_run,String)
+				Me.Adapter.DeleteCommand.Parameters(8).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(9).Value = CType(Original_date_nexttime_run,String)
 			End If
 			If (Original_name Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("Original_name")
 			Else
-				CType(Me.Adapter.DeleteCommand.Parameters(10),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_name,String)
+				Me.Adapter.DeleteCommand.Parameters(10).Value = CType(Original_name,String)
 			End If
 			If (Original_triggers_when Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("Original_triggers_when")
 			Else
-				CType(Me.Adapter.DeleteCommand.Parameters(11),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_triggers_when,String)
+				Me.Adapter.DeleteCommand.Parameters(11).Value = CType(Original_triggers_when,String)
 			End If
-			CType(Me.Adapter.DeleteCommand.Parameters(12),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_is_enables,Long)
+			Me.Adapter.DeleteCommand.Parameters(12).Value = CType(Original_is_enables,Long)
 			' break_on_fail is the one nullable number. An empty Nullable sets the flag to 1 and
 			' matches only a NULL column.
 			If (Original_break_on_fail.HasValue = true) Then
-				CType(Me.Adapter.DeleteCommand.Parameters(13),Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
-				CType(Me.Adapter.DeleteCommand.Parameters(14),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_break_on_fail.Value,Long)
+				Me.Adapter.DeleteCommand.Parameters(13).Value = CType(0,Object)
+				Me.Adapter.DeleteCommand.Parameters(14).Value = CType(Original_break_on_fail.Value,Long)
 			Else
-				CType(Me.Adapter.DeleteCommand.Parameters(13),Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
-				CType(Me.Adapter.DeleteCommand.Parameters(14),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.DeleteCommand.Parameters(13).Value = CType(1,Object)
+				Me.Adapter.DeleteCommand.Parameters(14).Value = Global.System.DBNull.Value
 			End If
 			' Remembered so that a connection the caller already opened, for example for a
 			' transaction, stays open afterward.
@@ -758,44 +758,44 @@ Namespace TectonicDataSetTableAdapters
 			If (id Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("id")
 			Else
-				CType(Me.Adapter.InsertCommand.Parameters(0),Devart.Data.SQLite.SQLiteParameter).Value = CType(id,String)
+				Me.Adapter.InsertCommand.Parameters(0).Value = CType(id,String)
 			End If
 			If (group_id Is Nothing) Then
-				CType(Me.Adapter.InsertCommand.Parameters(1),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.InsertCommand.Parameters(1).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.InsertCommand.Parameters(1),Devart.Data.SQLite.SQLiteParameter).Value = CType(group_id,String)
+				Me.Adapter.InsertCommand.Parameters(1).Value = CType(group_id,String)
 			End If
-			CType(Me.Adapter.InsertCommand.Parameters(2),Devart.Data.SQLite.SQLiteParameter).Value = CType(is_wait_between_actions,Long)
+			Me.Adapter.InsertCommand.Parameters(2).Value = CType(is_wait_between_actions,Long)
 			If (date_last_time_run Is Nothing) Then
-				CType(Me.Adapter.InsertCommand.Parameters(3),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.InsertCommand.Parameters(3),Devart.Data.SQLite.SQLiteParameter).Value = CType(date_last_time_run,String)
+				Me.Adapter.InsertCommand.Parameters(3).Value = CType(date_last_time_run,String)
 			End If
 			If (last_time_run_result Is Nothing) Then
-				CType(Me.Adapter.InsertCommand.Parameters(4),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.InsertCommand.Parameters(4).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.InsertCommand.Parameters(4),Devart.Data.SQLite.SQLiteParameter).Value = CType(last_time_run_result,String)
+				Me.Adapter.InsertCommand.Parameters(4).Value = CType(last_time_run_result,String)
 			End If
 			If (date_nexttime_run Is Nothing) Then
-				CType(Me.Adapter.InsertCommand.Parameters(5),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.InsertCommand.Parameters(5).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.InsertCommand.Parameters(5),Devart.Data.SQLite.SQLiteParameter).Value = CType(date_nexttime_run,String)
+				Me.Adapter.InsertCommand.Parameters(5).Value = CType(date_nexttime_run,String)
 			End If
 			If (name Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("name")
 			Else
-				CType(Me.Adapter.InsertCommand.Parameters(6),Devart.Data.SQLite.SQLiteParameter).Value = CType(name,String)
+				Me.Adapter.InsertCommand.Parameters(6).Value = CType(name,String)
 			End If
 			If (triggers_when Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("triggers_when")
 			Else
-				CType(Me.Adapter.InsertCommand.Parameters(7),Devart.Data.SQLite.SQLiteParameter).Value = CType(triggers_when,String)
+				Me.Adapter.InsertCommand.Parameters(7).Value = CType(triggers_when,String)
 			End If
-			CType(Me.Adapter.InsertCommand.Parameters(8),Devart.Data.SQLite.SQLiteParameter).Value = CType(is_enables,Long)
+			Me.Adapter.InsertCommand.Parameters(8).Value = CType(is_enables,Long)
 			If (break_on_fail.HasValue = true) Then
-				CType(Me.Adapter.InsertCommand.Parameters(9),Devart.Data.SQLite.SQLiteParameter).Value = CType(break_on_fail.Value,Long)
+				Me.Adapter.InsertCommand.Parameters(9).Value = CType(break_on_fail.Value,Long)
 			Else
-				CType(Me.Adapter.InsertCommand.Parameters(9),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.InsertCommand.Parameters(9).Value = Global.System.DBNull.Value
 			End If
 			Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
 			If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -843,98 +843,98 @@ Namespace TectonicDataSetTableAdapters
 			If (id Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("id")
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(0),Devart.Data.SQLite.SQLiteParameter).Value = CType(id,String)
+				Me.Adapter.UpdateCommand.Parameters(0).Value = CType(id,String)
 			End If
 			If (group_id Is Nothing) Then
-				CType(Me.Adapter.UpdateCommand.Parameters(1),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(1).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(1),Devart.Data.SQLite.SQLiteParameter).Value = CType(group_id,String)
+				Me.Adapter.UpdateCommand.Parameters(1).Value = CType(group_id,String)
 			End If
-			CType(Me.Adapter.UpdateCommand.Parameters(2),Devart.Data.SQLite.SQLiteParameter).Value = CType(is_wait_between_actions,Long)
+			Me.Adapter.UpdateCommand.Parameters(2).Value = CType(is_wait_between_actions,Long)
 			If (date_last_time_run Is Nothing) Then
-				CType(Me.Adapter.UpdateCommand.Parameters(3),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(3),Devart.Data.SQLite.SQLiteParameter).Value = CType(date_last_time_run,String)
+				Me.Adapter.UpdateCommand.Parameters(3).Value = CType(date_last_time_run,String)
 			End If
 			If (last_time_run_result Is Nothing) Then
-				CType(Me.Adapter.UpdateCommand.Parameters(4),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(4).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(4),Devart.Data.SQLite.SQLiteParameter).Value = CType(last_time_run_result,String)
+				Me.Adapter.UpdateCommand.Parameters(4).Value = CType(last_time_run_result,String)
 			End If
 			If (date_nexttime_run Is Nothing) Then
-				CType(Me.Adapter.UpdateCommand.Parameters(5),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(5).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(5),Devart.Data.SQLite.SQLiteParameter).Value = CType(date_nexttime_run,String)
+				Me.Adapter.UpdateCommand.Parameters(5).Value = CType(date_nexttime_run,String)
 			End If
 			If (name Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("name")
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(6),Devart.Data.SQLite.SQLiteParameter).Value = CType(name,String)
+				Me.Adapter.UpdateCommand.Parameters(6).Value = CType(name,String)
 			End If
 			If (triggers_when Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("triggers_when")
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(7),Devart.Data.SQLite.SQLiteParameter).Value = CType(triggers_when,String)
+				Me.Adapter.UpdateCommand.Parameters(7).Value = CType(triggers_when,String)
 			End If
-			CType(Me.Adapter.UpdateCommand.Parameters(8),Devart.Data.SQLite.SQLiteParameter).Value = CType(is_enables,Long)
+			Me.Adapter.UpdateCommand.Parameters(8).Value = CType(is_enables,Long)
 			If (break_on_fail.HasValue = true) Then
-				CType(Me.Adapter.UpdateCommand.Parameters(9),Devart.Data.SQLite.SQLiteParameter).Value = CType(break_on_fail.Value,Long)
+				Me.Adapter.UpdateCommand.Parameters(9).Value = CType(break_on_fail.Value,Long)
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(9),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(9).Value = Global.System.DBNull.Value
 			End If
 			' Original values fill the WHERE part exactly as in Delete, shifted by 10. For
 			' example, Original_group_id's flag is at 11 and its value at 12.
 			If (Original_id Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("Original_id")
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(10),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_id,String)
+				Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Original_id,String)
 			End If
 			If (Original_group_id Is Nothing) Then
-				CType(Me.Adapter.UpdateCommand.Parameters(11),Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
-				CType(Me.Adapter.UpdateCommand.Parameters(12),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(11).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(12).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(11),Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
-				CType(Me.Adapter.UpdateCommand.Parameters(12),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_group_id,String)
+				Me.Adapter.UpdateCommand.Parameters(11).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(12).Value = CType(Original_group_id,String)
 			End If
-			CType(Me.Adapter.UpdateCommand.Parameters(13),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_is_wait_between_actions,Long)
+			Me.Adapter.UpdateCommand.Parameters(13).Value = CType(Original_is_wait_between_actions,Long)
 			If (Original_date_last_time_run Is Nothing) Then
-				CType(Me.Adapter.UpdateCommand.Parameters(14),Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
-				CType(Me.Adapter.UpdateCommand.Parameters(15),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(14).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(15).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(14),Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
-				CType(Me.Adapter.UpdateCommand.Parameters(15),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_date_last_time_run,String)
+				Me.Adapter.UpdateCommand.Parameters(14).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(15).Value = CType(Original_date_last_time_run,String)
 			End If
 			If (Original_last_time_run_result Is Nothing) Then
-				CType(Me.Adapter.UpdateCommand.Parameters(16),Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
-				CType(Me.Adapter.UpdateCommand.Parameters(17),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(16).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(17).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(16),Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
-				CType(Me.Adapter.UpdateCommand.Parameters(17),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_last_time_run_result,String)
+				Me.Adapter.UpdateCommand.Parameters(16).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(17).Value = CType(Original_last_time_run_result,String)
 			End If
 			If (Original_date_nexttime_run Is Nothing) Then
-				CType(Me.Adapter.UpdateCommand.Parameters(18),Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
-				CType(Me.Adapter.UpdateCommand.Parameters(19),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(18).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(19).Value = Global.System.DBNull.Value
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(18),Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
-				CType(Me.Adapter.UpdateCommand.Parameters(19),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_date_nexttime_run,String)
+				Me.Adapter.UpdateCommand.Parameters(18).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(19).Value = CType(Original_date_nexttime_run,String)
 			End If
 			If (Original_name Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("Original_name")
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(20),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_name,String)
+				Me.Adapter.UpdateCommand.Parameters(20).Value = CType(Original_name,String)
 			End If
 			If (Original_triggers_when Is Nothing) Then
 				Throw New Global.System.ArgumentNullException("Original_triggers_when")
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(21),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_triggers_when,String)
+				Me.Adapter.UpdateCommand.Parameters(21).Value = CType(Original_triggers_when,String)
 			End If
-			CType(Me.Adapter.UpdateCommand.Parameters(22),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_is_enables,Long)
+			Me.Adapter.UpdateCommand.Parameters(22).Value = CType(Original_is_enables,Long)
 			If (Original_break_on_fail.HasValue = true) Then
-				CType(Me.Adapter.UpdateCommand.Parameters(23),Devart.Data.SQLite.SQLiteParameter).Value = CType(0,Object)
-				CType(Me.Adapter.UpdateCommand.Parameters(24),Devart.Data.SQLite.SQLiteParameter).Value = CType(Original_break_on_fail.Value,Long)
+				Me.Adapter.UpdateCommand.Parameters(23).Value = CType(0,Object)
+				Me.Adapter.UpdateCommand.Parameters(24).Value = CType(Original_break_on_fail.Value,Long)
 			Else
-				CType(Me.Adapter.UpdateCommand.Parameters(23),Devart.Data.SQLite.SQLiteParameter).Value = CType(1,Object)
-				CType(Me.Adapter.UpdateCommand.Parameters(24),Devart.Data.SQLite.SQLiteParameter).Value = Global.System.DBNull.Value
+				Me.Adapter.UpdateCommand.Parameters(23).Value = CType(1,Object)
+				Me.Adapter.UpdateCommand.Parameters(24).Value = Global.System.DBNull.Value
 			End If
 			Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
 			If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _

@@ -506,33 +506,33 @@ Namespace TectonicDataSetTableAdapters
             If (Original_trigger_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_trigger_id")
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(0),Devart.Common.DbParameterBase).Value = CType(Original_trigger_id,String)
+                Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_trigger_id,String)
             End If
             If (Original_task_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_task_id")
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(1),Devart.Common.DbParameterBase).Value = CType(Original_task_id,String)
+                Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_task_id,String)
             End If
-            CType(Me.Adapter.DeleteCommand.Parameters(2),Devart.Common.DbParameterBase).Value = CType(Original_type,Long)
+            Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_type,Long)
             ' Example: Original_description = Nothing sets the flag to 1 and the value to DBNull,
             ' so the clause becomes (1 = 1 AND description IS NULL) OR (description = NULL). That
             ' matches only rows whose description is NULL. A value of "abc" sets the flag to 0 and
             ' matches only rows where description = 'abc'.
             If (Original_description Is Nothing) Then
-                CType(Me.Adapter.DeleteCommand.Parameters(3),Devart.Common.DbParameterBase).Value = CType(1,Object)
-                CType(Me.Adapter.DeleteCommand.Parameters(4),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.DeleteCommand.Parameters(3).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(4).Value = Global.System.DBNull.Value
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(3),Devart.Common.DbParameterBase).Value = CType(0,Object)
-                CType(Me.Adapter.DeleteCommand.Parameters(4),Devart.Common.DbParameterBase).Value = CType(Original_description,String)
+                Me.Adapter.DeleteCommand.Parameters(3).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_description,String)
             End If
             ' A Nullable with no value is handled like a null string: flag 1 and DBNull, matching
             ' only rows where misfireCommand IS NULL.
             If (Original_misfireCommand.HasValue = true) Then
-                CType(Me.Adapter.DeleteCommand.Parameters(5),Devart.Common.DbParameterBase).Value = CType(0,Object)
-                CType(Me.Adapter.DeleteCommand.Parameters(6),Devart.Common.DbParameterBase).Value = CType(Original_misfireCommand.Value,Long)
+                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(0,Object)
+                Me.Adapter.DeleteCommand.Parameters(6).Value = CType(Original_misfireCommand.Value,Long)
             Else
-                CType(Me.Adapter.DeleteCommand.Parameters(5),Devart.Common.DbParameterBase).Value = CType(1,Object)
-                CType(Me.Adapter.DeleteCommand.Parameters(6),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(1,Object)
+                Me.Adapter.DeleteCommand.Parameters(6).Value = Global.System.DBNull.Value
             End If
             ' The state is captured before opening, so the Finally block closes only a connection
             ' that this call opened. A connection the caller already had open, for example around
@@ -545,11 +545,11 @@ Namespace TectonicDataSetTableAdapters
             Try 
                 ' Returns the number of rows affected. A result of 0 means no row still matched
                 ' the original values, and no exception is raised for it.
-                Dim returnValue As Integer = CType(Me.Adapter.DeleteCommand,Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.DeleteCommand.Connection,Devart.Common.DbConnectionBase).Close
+                    Me.Adapter.DeleteCommand.Connection.Close
                 End If
             End Try
         End Function
@@ -562,41 +562,41 @@ Namespace TectonicDataSetTableAdapters
             If (trigger_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("trigger_id")
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(0),Devart.Common.DbParameterBase).Value = CType(trigger_id,String)
+                Me.Adapter.InsertCommand.Parameters(0).Value = CType(trigger_id,String)
             End If
             If (task_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("task_id")
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(1),Devart.Common.DbParameterBase).Value = CType(task_id,String)
+                Me.Adapter.InsertCommand.Parameters(1).Value = CType(task_id,String)
             End If
-            CType(Me.Adapter.InsertCommand.Parameters(2),Devart.Common.DbParameterBase).Value = CType(type,Long)
+            Me.Adapter.InsertCommand.Parameters(2).Value = CType(type,Long)
             ' Null byte arrays are stored as SQL NULL. A zero-length array is not Nothing and is
             ' passed through as a value.
             If (inner_trigger Is Nothing) Then
-                CType(Me.Adapter.InsertCommand.Parameters(3),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.InsertCommand.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(3),Devart.Common.DbParameterBase).Value = CType(inner_trigger,Byte())
+                Me.Adapter.InsertCommand.Parameters(3).Value = CType(inner_trigger,Byte())
             End If
             If (task Is Nothing) Then
-                CType(Me.Adapter.InsertCommand.Parameters(4),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.InsertCommand.Parameters(4).Value = Global.System.DBNull.Value
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(4),Devart.Common.DbParameterBase).Value = CType(task,Byte())
+                Me.Adapter.InsertCommand.Parameters(4).Value = CType(task,Byte())
             End If
             If (calendar Is Nothing) Then
-                CType(Me.Adapter.InsertCommand.Parameters(5),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.InsertCommand.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(5),Devart.Common.DbParameterBase).Value = CType(calendar,Byte())
+                Me.Adapter.InsertCommand.Parameters(5).Value = CType(calendar,Byte())
             End If
             If (description Is Nothing) Then
-                CType(Me.Adapter.InsertCommand.Parameters(6),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.InsertCommand.Parameters(6).Value = Global.System.DBNull.Value
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(6),Devart.Common.DbParameterBase).Value = CType(description,String)
+                Me.Adapter.InsertCommand.Parameters(6).Value = CType(description,String)
             End If
             ' A Nullable with no value becomes SQL NULL.
             If (misfireCommand.HasValue = true) Then
-                CType(Me.Adapter.InsertCommand.Parameters(7),Devart.Common.DbParameterBase).Value = CType(misfireCommand.Value,Long)
+                Me.Adapter.InsertCommand.Parameters(7).Value = CType(misfireCommand.Value,Long)
             Else
-                CType(Me.Adapter.InsertCommand.Parameters(7),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.InsertCommand.Parameters(7).Value = Global.System.DBNull.Value
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
             If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -604,11 +604,11 @@ Namespace TectonicDataSetTableAdapters
                 Me.Adapter.InsertCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.InsertCommand,Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.InsertCommand.Connection,Devart.Common.DbConnectionBase).Close
+                    Me.Adapter.InsertCommand.Connection.Close
                 End If
             End Try
         End Function
@@ -624,64 +624,64 @@ Namespace TectonicDataSetTableAdapters
             If (trigger_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("trigger_id")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(0),Devart.Common.DbParameterBase).Value = CType(trigger_id,String)
+                Me.Adapter.UpdateCommand.Parameters(0).Value = CType(trigger_id,String)
             End If
             If (task_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("task_id")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(1),Devart.Common.DbParameterBase).Value = CType(task_id,String)
+                Me.Adapter.UpdateCommand.Parameters(1).Value = CType(task_id,String)
             End If
-            CType(Me.Adapter.UpdateCommand.Parameters(2),Devart.Common.DbParameterBase).Value = CType(type,Long)
+            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(type,Long)
             If (inner_trigger Is Nothing) Then
-                CType(Me.Adapter.UpdateCommand.Parameters(3),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.UpdateCommand.Parameters(3).Value = Global.System.DBNull.Value
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(3),Devart.Common.DbParameterBase).Value = CType(inner_trigger,Byte())
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(inner_trigger,Byte())
             End If
             If (task Is Nothing) Then
-                CType(Me.Adapter.UpdateCommand.Parameters(4),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.UpdateCommand.Parameters(4).Value = Global.System.DBNull.Value
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(4),Devart.Common.DbParameterBase).Value = CType(task,Byte())
+                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(task,Byte())
             End If
             If (calendar Is Nothing) Then
-                CType(Me.Adapter.UpdateCommand.Parameters(5),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.UpdateCommand.Parameters(5).Value = Global.System.DBNull.Value
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(5),Devart.Common.DbParameterBase).Value = CType(calendar,Byte())
+                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(calendar,Byte())
             End If
             If (description Is Nothing) Then
-                CType(Me.Adapter.UpdateCommand.Parameters(6),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.UpdateCommand.Parameters(6).Value = Global.System.DBNull.Value
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(6),Devart.Common.DbParameterBase).Value = CType(description,String)
+                Me.Adapter.UpdateCommand.Parameters(6).Value = CType(description,String)
             End If
             If (misfireCommand.HasValue = true) Then
-                CType(Me.Adapter.UpdateCommand.Parameters(7),Devart.Common.DbParameterBase).Value = CType(misfireCommand.Value,Long)
+                Me.Adapter.UpdateCommand.Parameters(7).Value = CType(misfireCommand.Value,Long)
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(7),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.UpdateCommand.Parameters(7).Value = Global.System.DBNull.Value
             End If
             ' Parameters 8 to 14 use the same flag and value scheme as Delete, shifted by 8.
             If (Original_trigger_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_trigger_id")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(8),Devart.Common.DbParameterBase).Value = CType(Original_trigger_id,String)
+                Me.Adapter.UpdateCommand.Parameters(8).Value = CType(Original_trigger_id,String)
             End If
             If (Original_task_id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("Original_task_id")
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(9),Devart.Common.DbParameterBase).Value = CType(Original_task_id,String)
+                Me.Adapter.UpdateCommand.Parameters(9).Value = CType(Original_task_id,String)
             End If
-            CType(Me.Adapter.UpdateCommand.Parameters(10),Devart.Common.DbParameterBase).Value = CType(Original_type,Long)
+            Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Original_type,Long)
             If (Original_description Is Nothing) Then
-                CType(Me.Adapter.UpdateCommand.Parameters(11),Devart.Common.DbParameterBase).Value = CType(1,Object)
-                CType(Me.Adapter.UpdateCommand.Parameters(12),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.UpdateCommand.Parameters(11).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(12).Value = Global.System.DBNull.Value
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(11),Devart.Common.DbParameterBase).Value = CType(0,Object)
-                CType(Me.Adapter.UpdateCommand.Parameters(12),Devart.Common.DbParameterBase).Value = CType(Original_description,String)
+                Me.Adapter.UpdateCommand.Parameters(11).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(12).Value = CType(Original_description,String)
             End If
             If (Original_misfireCommand.HasValue = true) Then
-                CType(Me.Adapter.UpdateCommand.Parameters(13),Devart.Common.DbParameterBase).Value = CType(0,Object)
-                CType(Me.Adapter.UpdateCommand.Parameters(14),Devart.Common.DbParameterBase).Value = CType(Original_misfireCommand.Value,Long)
+                Me.Adapter.UpdateCommand.Parameters(13).Value = CType(0,Object)
+                Me.Adapter.UpdateCommand.Parameters(14).Value = CType(Original_misfireCommand.Value,Long)
             Else
-                CType(Me.Adapter.UpdateCommand.Parameters(13),Devart.Common.DbParameterBase).Value = CType(1,Object)
-                CType(Me.Adapter.UpdateCommand.Parameters(14),Devart.Common.DbParameterBase).Value = Global.System.DBNull.Value
+                Me.Adapter.UpdateCommand.Parameters(13).Value = CType(1,Object)
+                Me.Adapter.UpdateCommand.Parameters(14).Value = Global.System.DBNull.Value
             End If
             Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
             If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -689,11 +689,11 @@ Namespace TectonicDataSetTableAdapters
                 Me.Adapter.UpdateCommand.Connection.Open
             End If
             Try 
-                Dim returnValue As Integer = CType(Me.Adapter.UpdateCommand,Devart.Common.DbCommandBase).ExecuteNonQuery
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
-                    CType(Me.Adapter.UpdateCommand.Connection,Devart.Common.DbConnectionBase).Close
+                    Me.Adapter.UpdateCommand.Connection.Close
                 End If
             End Try
         End Function

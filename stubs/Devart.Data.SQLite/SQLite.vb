@@ -3,22 +3,6 @@
 ' Microsoft.Data.Sqlite: "?" placeholders bind the Parameters collection by position, ":name"
 ' placeholders by name (a name the collection lacks is NULL, as SQLite leaves an unbound parameter),
 ' and text quoted with "...", `...`, [...] or '...' passes through untouched.
-Namespace Devart.Common
-
-    Public MustInherit Class DbConnectionBase
-        Inherits DbConnection
-    End Class
-
-    Public MustInherit Class DbCommandBase
-        Inherits DbCommand
-    End Class
-
-    Public MustInherit Class DbParameterBase
-        Inherits DbParameter
-    End Class
-
-End Namespace
-
 Namespace Devart.Data.SQLite
 
     Public Enum SQLiteType
@@ -31,7 +15,7 @@ Namespace Devart.Data.SQLite
     End Enum
 
     Public Class SQLiteConnection
-        Inherits Global.Devart.Common.DbConnectionBase
+        Inherits DbConnection
 
         Friend ReadOnly Inner As New Global.Microsoft.Data.Sqlite.SqliteConnection()
 
@@ -131,7 +115,7 @@ Namespace Devart.Data.SQLite
     End Class
 
     Public Class SQLiteParameter
-        Inherits Global.Devart.Common.DbParameterBase
+        Inherits DbParameter
 
         Public Property SQLiteType As SQLiteType
         Public Overrides Property DbType As Global.System.Data.DbType = Global.System.Data.DbType.String
@@ -241,7 +225,7 @@ Namespace Devart.Data.SQLite
     End Class
 
     Public Class SQLiteCommand
-        Inherits Global.Devart.Common.DbCommandBase
+        Inherits DbCommand
 
         Private ReadOnly _parameters As New SQLiteParameterCollection()
         Private _connection As SQLiteConnection
